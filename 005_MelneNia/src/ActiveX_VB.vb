@@ -29,9 +29,9 @@ Friend Class ActiveX_VB
 				'--the program to 'connect, but if there is an address, port, and/or service entered into
 				'--the port (1-32) SetConfigItem will cause the port to connect to the specified device.
 
-				Act6530x1.SetConfigItem("TCPAddress" & Str(X), gaddress)
-				Act6530x1.SetConfigItem("TCPPort" & Str(X), gport)
-				Act6530x1.SetConfigItem("TCPService" & Str(X), gservice)
+				Act6530x1.SetConfigItem("TCPAddress" & CStr(X), gaddress)
+				Act6530x1.SetConfigItem("TCPPort" & CStr(X), gport)
+				Act6530x1.SetConfigItem("TCPService" & CStr(X), gservice)
 			Next
 		End If
 		Act6530x1.Focus()

@@ -4,7 +4,6 @@
 ''' </summary>
 Module Globals_Renamed
 
-    Public DialogOK As Boolean
     Public srows As String
     Public scols As String
     Public gftp As Boolean
@@ -12,9 +11,6 @@ Module Globals_Renamed
     Public gixf As Boolean
     Public sextent As String
     Public sfilename As String
-    Public gaddress As String
-    Public gport As String
-    Public gservice As String
     Public gbmbsize As String
     Public gbmbcheck As String
     Public gimage As String

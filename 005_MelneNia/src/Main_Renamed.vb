@@ -9,9 +9,9 @@ Public Class Main_Renamed
             Dim Count As Integer
             ' The same address, port and service go to every session from 1 to 32.
             For Count = 1 To 32
-                ACT6530x1.SetConfigItem("TCPAddress" & Str(Count), gaddress)
-                ACT6530x1.SetConfigItem("TCPPort" & Str(Count), gport)
-                ACT6530x1.SetConfigItem("TCPService" & Str(Count), gservice)
+                ACT6530x1.SetConfigItem("TCPAddress" & CStr(Count), gaddress)
+                ACT6530x1.SetConfigItem("TCPPort" & CStr(Count), gport)
+                ACT6530x1.SetConfigItem("TCPService" & CStr(Count), gservice)
 
             Next Count
         End If
