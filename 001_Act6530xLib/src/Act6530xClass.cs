@@ -361,6 +361,16 @@ namespace Act6530xLib
 		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
 		extern void _DAct6530x.AboutBox();
 		/// <summary>
+		/// The control's events: those of its default source interface under their own names, and
+		/// those of IAct6530xEvents with the interface's name in front.
+		/// </summary>
+		public virtual extern event _DAct6530xEvents_OnSelectionChangedEventHandler OnSelectionChanged;
+		public virtual extern event _DAct6530xEvents_RawKeyEventHandler RawKey;
+		public virtual extern event _DAct6530xEvents_OnCommandLineEnteredEventHandler OnCommandLineEntered;
+		public virtual extern event IAct6530xEvents_OnSelectionChangedEventHandler IAct6530xEvents_Event_OnSelectionChanged;
+		public virtual extern event IAct6530xEvents_RawKeyEventHandler IAct6530xEvents_Event_RawKey;
+		public virtual extern event IAct6530xEvents_OnCommandLineEnteredEventHandler IAct6530xEvents_Event_OnCommandLineEntered;
+		/// <summary>
 		/// DispId -552 is the standard DISPID_ABOUTBOX that ActiveX containers call to show the
 		/// control's About dialog; changing it breaks that hook.
 		/// </summary>

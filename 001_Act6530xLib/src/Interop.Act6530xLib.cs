@@ -719,4 +719,189 @@ namespace Act6530xLib {
             GC.SuppressFinalize(this);
         }
     }
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
+    [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
+    public sealed class _DAct6530xEvents_SinkHelper : _DAct6530xEvents {
+        
+        public _DAct6530xEvents_OnSelectionChangedEventHandler m_OnSelectionChangedDelegate;
+        
+        public _DAct6530xEvents_RawKeyEventHandler m_RawKeyDelegate;
+        
+        public _DAct6530xEvents_OnCommandLineEnteredEventHandler m_OnCommandLineEnteredDelegate;
+        
+        public int m_dwCookie;
+        
+        public void OnSelectionChanged() {
+            if ((this.m_OnSelectionChangedDelegate != null)) {
+                this.m_OnSelectionChangedDelegate();
+            }
+        }
+        
+        public void RawKey(ref int piKey, ref int piUnicode, ref short psContinue) {
+            if ((this.m_RawKeyDelegate != null)) {
+                this.m_RawKeyDelegate(ref piKey, ref piUnicode, ref psContinue);
+            }
+        }
+        
+        public void OnCommandLineEntered(string inCommandLine) {
+            if ((this.m_OnCommandLineEnteredDelegate != null)) {
+                this.m_OnCommandLineEnteredDelegate(inCommandLine);
+            }
+        }
+
+		internal _DAct6530xEvents_SinkHelper()
+        {
+            this.m_dwCookie = 0;
+            this.m_OnSelectionChangedDelegate = null;
+            this.m_RawKeyDelegate = null;
+            this.m_OnCommandLineEnteredDelegate = null;
+        }
+    }
+
+    internal sealed partial class _DAct6530xEvents_EventProvider : _DAct6530xEvents_Event, IDisposable {
+        
+        private System.Runtime.InteropServices.ComTypes.IConnectionPointContainer m_ConnectionPointContainer;
+        
+        private System.Collections.ArrayList m_aEventSinkHelpers;
+        
+        private System.Runtime.InteropServices.ComTypes.IConnectionPoint m_ConnectionPoint;
+        
+        private void Init() {
+            System.Runtime.InteropServices.ComTypes.IConnectionPoint tempConnectionPoint = null;
+            System.Guid tmpGUID = new System.Guid(new byte[] {38, 235, 102, 76, 253, 0, 212, 17, 164, 168, 0, 80, 4, 99, 121, 53});
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref tmpGUID, out tempConnectionPoint);
+            this.m_ConnectionPoint = tempConnectionPoint;
+            this.m_aEventSinkHelpers = new System.Collections.ArrayList();
+        }
+        
+        public void add_OnSelectionChanged(_DAct6530xEvents_OnSelectionChangedEventHandler handler) {
+            lock (this) {
+                if ((this.m_ConnectionPoint == null)) {
+                    this.Init();
+                }
+                _DAct6530xEvents_SinkHelper helper = new _DAct6530xEvents_SinkHelper();
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(helper, out cookie);
+                helper.m_dwCookie = cookie;
+                helper.m_OnSelectionChangedDelegate = handler;
+                this.m_aEventSinkHelpers.Add(helper);
+            }
+        }
+        
+        public void remove_OnSelectionChanged(_DAct6530xEvents_OnSelectionChangedEventHandler handler) {
+            lock (this) {
+                if ((this.m_aEventSinkHelpers == null)) {
+                    return;
+                }
+                int cnt = this.m_aEventSinkHelpers.Count;
+                int index = 0;
+                for (
+                ; (index < cnt); 
+                index = (index + 1)) {
+                    _DAct6530xEvents_SinkHelper helper = ((_DAct6530xEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
+                    if (((helper.m_OnSelectionChangedDelegate != null) 
+                                && helper.m_OnSelectionChangedDelegate.Equals(handler))) {
+                        this.m_aEventSinkHelpers.RemoveAt(index);
+                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                        if ((cnt == 1)) {
+                            Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                            this.m_ConnectionPoint = null;
+                            this.m_aEventSinkHelpers = null;
+                        }
+                        break;
+                    }
+                }
+            }
+        }
+        
+        public void add_RawKey(_DAct6530xEvents_RawKeyEventHandler handler) {
+            lock (this) {
+                if ((this.m_ConnectionPoint == null)) {
+                    this.Init();
+                }
+                _DAct6530xEvents_SinkHelper helper = new _DAct6530xEvents_SinkHelper();
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(helper, out cookie);
+                helper.m_dwCookie = cookie;
+                helper.m_RawKeyDelegate = handler;
+                this.m_aEventSinkHelpers.Add(helper);
+            }
+        }
+        
+        public void remove_RawKey(_DAct6530xEvents_RawKeyEventHandler handler) {
+            lock (this) {
+                if ((this.m_aEventSinkHelpers == null)) {
+                    return;
+                }
+                int cnt = this.m_aEventSinkHelpers.Count;
+                int index = 0;
+                for (
+                ; (index < cnt); 
+                index = (index + 1)) {
+                    _DAct6530xEvents_SinkHelper helper = ((_DAct6530xEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
+                    if (((helper.m_RawKeyDelegate != null) 
+                                && helper.m_RawKeyDelegate.Equals(handler))) {
+                        this.m_aEventSinkHelpers.RemoveAt(index);
+                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                        if ((cnt == 1)) {
+                            Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                            this.m_ConnectionPoint = null;
+                            this.m_aEventSinkHelpers = null;
+                        }
+                        break;
+                    }
+                }
+            }
+        }
+        
+        public void add_OnCommandLineEntered(_DAct6530xEvents_OnCommandLineEnteredEventHandler handler) {
+            lock (this) {
+                if ((this.m_ConnectionPoint == null)) {
+                    this.Init();
+                }
+                _DAct6530xEvents_SinkHelper helper = new _DAct6530xEvents_SinkHelper();
+                int cookie = 0;
+                this.m_ConnectionPoint.Advise(helper, out cookie);
+                helper.m_dwCookie = cookie;
+                helper.m_OnCommandLineEnteredDelegate = handler;
+                this.m_aEventSinkHelpers.Add(helper);
+            }
+        }
+        
+        public void remove_OnCommandLineEntered(_DAct6530xEvents_OnCommandLineEnteredEventHandler handler) {
+            lock (this) {
+                if ((this.m_aEventSinkHelpers == null)) {
+                    return;
+                }
+                int cnt = this.m_aEventSinkHelpers.Count;
+                int index = 0;
+                for (
+                ; (index < cnt); 
+                index = (index + 1)) {
+                    _DAct6530xEvents_SinkHelper helper = ((_DAct6530xEvents_SinkHelper)(this.m_aEventSinkHelpers[index]));
+                    if (((helper.m_OnCommandLineEnteredDelegate != null) 
+                                && helper.m_OnCommandLineEnteredDelegate.Equals(handler))) {
+                        this.m_aEventSinkHelpers.RemoveAt(index);
+                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                        if ((cnt == 1)) {
+                            Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                            this.m_ConnectionPoint = null;
+                            this.m_aEventSinkHelpers = null;
+                        }
+                        break;
+                    }
+                }
+            }
+        }
+		public _DAct6530xEvents_EventProvider(object container)
+		{
+            this.m_ConnectionPointContainer = ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(container));
+        }
+
+		public void Dispose() {
+            typeof(object).GetMethod("Finalize", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).Invoke(this, null);
+            GC.SuppressFinalize(this);
+        }
+    }
+
 }
