@@ -54,12 +54,16 @@ Public Class AxAct6530x
         Dim reader As New Threading.Thread(
             Sub()
                 Dim buffer(4095) As Byte
-                Dim count = host.Read(buffer, 0, buffer.Length)
-                Do While count > 0
-                    Dim received = System.Text.Encoding.GetEncoding(28591).GetString(buffer, 0, count)
-                    BeginInvoke(New Action(Sub() Show(received)))
-                    count = host.Read(buffer, 0, buffer.Length)
-                Loop
+                Try
+                    Dim count = host.Read(buffer, 0, buffer.Length)
+                    Do While count > 0
+                        Dim received = System.Text.Encoding.GetEncoding(28591).GetString(buffer, 0, count)
+                        BeginInvoke(New Action(Sub() Show(received)))
+                        count = host.Read(buffer, 0, buffer.Length)
+                    Loop
+                Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is ObjectDisposedException
+                    ' The control was closed, and its connection with it.
+                End Try
             End Sub)
         reader.IsBackground = True
         reader.Start()
@@ -99,6 +103,11 @@ Public Class AxAct6530x
         Focus()
         Return 0
     End Function
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso stream IsNot Nothing Then stream.Close()
+        MyBase.Dispose(disposing)
+    End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         MyBase.OnPaint(e)
