@@ -58,7 +58,7 @@ Public Class AxAct6530x
                     Dim count = host.Read(buffer, 0, buffer.Length)
                     Do While count > 0
                         Dim received = System.Text.Encoding.GetEncoding(28591).GetString(buffer, 0, count)
-                        BeginInvoke(New Action(Sub() Show(received)))
+                        BeginInvoke(New Action(Sub() ShowReceived(received)))
                         count = host.Read(buffer, 0, buffer.Length)
                     Loop
                 Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is ObjectDisposedException
@@ -70,7 +70,7 @@ Public Class AxAct6530x
         Return True
     End Function
 
-    Private Sub Show(ByVal received As String)
+    Private Sub ShowReceived(ByVal received As String)
         Text &= received
         Invalidate()
     End Sub
