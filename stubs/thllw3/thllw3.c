@@ -176,7 +176,7 @@ static void info(const char *name)
 
 static void run(void)
 {
-    char command[SIZE + 1], heading[SIZE + 16], arg[SIZE + 1], *names[ROWS];
+    char command[SIZE + 1], path[SIZE + 4096], arg[SIZE + 1], *names[ROWS];
     int cpu, n;
     memcpy(command, line, length);
     command[length] = 0;
@@ -197,11 +197,11 @@ static void run(void)
             free(names[i]);
         }
     } else if (sscanf(command, "fup subvols %s", arg) == 1) {
-        host_path(arg, heading, sizeof heading);
-        grid(arg, heading, 1);
+        host_path(arg, path, sizeof path);
+        grid(arg, path, 1);
     } else if (sscanf(command, "fup files %s", arg) == 1) {
-        host_path(arg, heading, sizeof heading);
-        grid(arg, heading, 0);
+        host_path(arg, path, sizeof path);
+        grid(arg, path, 0);
     } else if (sscanf(command, "fup info %s", arg) == 1)
         info(arg);
     else if (strcmp(command, "setprompt none") != 0)
