@@ -8,7 +8,7 @@ Public Class Document
     Private ReadOnly pages As New List(Of String)
     Private page As Integer = 1
     Private cursor As Integer = 1
-    Private selectionStart As Integer
+    ''' <summary>The selection ends at the cursor: SelRight widens it and moves the cursor with it.</summary>
     Private selectionLength As Integer
 
     Public Sub New()
@@ -49,7 +49,6 @@ Public Class Document
                 page = Math.Min(page + 1, pages.Count)
                 cursor = 1
             Case 231 ' SelRight
-                If selectionLength = 0 Then selectionStart = cursor
                 selectionLength += 1
                 cursor = Math.Min(cursor + 1, 1920)
         End Select

@@ -189,8 +189,8 @@ static void run(void)
     else if (strcmp(command, "sysinfo") == 0)
         sysinfo();
     else if (strcmp(command, "fup vols") == 0) {
-        put(row++, 0, "Volume", COLS);
-        put(row - 1, 53, "Biggest", COLS);
+        put(row, 0, "Volume", COLS);
+        put(row++, 53, "Biggest", COLS);
         n = list(host(), 1, 1, names, ROWS - 3);
         for (int i = 0; i < n; i++) {
             put(row++, 0, names[i], 10);
