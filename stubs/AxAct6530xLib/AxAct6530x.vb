@@ -47,7 +47,8 @@ Public Class AxAct6530x
     Public Function Connect() As Boolean
         Try
             stream = New TcpClient(GetConfigItem("TCPAddress1"), CInt(GetConfigItem("TCPPort1"))).GetStream()
-        Catch ex As Exception When TypeOf ex Is SocketException OrElse TypeOf ex Is InvalidCastException
+        Catch ex As Exception When TypeOf ex Is SocketException OrElse TypeOf ex Is InvalidCastException OrElse
+                                   TypeOf ex Is ArgumentOutOfRangeException OrElse TypeOf ex Is OverflowException
             Return False
         End Try
         Dim host = stream

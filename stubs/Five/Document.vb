@@ -45,8 +45,8 @@ Public Class Document
                 cursor = 1
             Case 77 ' CursorRight
                 cursor = Math.Min(cursor + 1, 1920)
-            Case 81 ' NextPage
-                page = Math.Min(page + 1, pages.Count)
+            Case 81 ' NextPage: the pages are a ring, so the last page is followed by the first
+                page = page Mod pages.Count + 1
                 cursor = 1
             Case 231 ' SelRight
                 selectionLength += 1

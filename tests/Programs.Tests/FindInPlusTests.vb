@@ -78,6 +78,14 @@ Public Class FindInPlusTests
     End Sub
 
     <Fact>
+    Public Sub ANewSearchAfterNotFoundStartsOnTheFirstPage()
+        Find("zulu")
+        window.stopNewSearchBTN.PerformClick()
+        Assert.Equal("String found!!!", Find("bravo"))
+        Assert.Equal(7 + 5, Cursor)
+    End Sub
+
+    <Fact>
     Public Sub FindWithAnEmptyPhraseAsksForOne()
         Assert.Equal("You must enter a search string before you click Find!", Find(""))
         Assert.True(window.findBTN.Enabled)
