@@ -14,6 +14,11 @@ Public Class findInPlus
     Private pagesToSearch As Integer
     Private cursorPageStartup As Integer
     ''' <summary>
+    ''' Set by Stop / New Search and by closing the dialog; a scan checks it after each DoEvents and
+    ''' ends there.
+    ''' </summary>
+    Private searchStopped As Boolean
+    ''' <summary>
     ''' Declared without a type, so it is Object and every call on it is bound at run time.
     ''' </summary>
     Private objfive
@@ -128,7 +133,9 @@ Public Class findInPlus
     End Sub
 
     Private Sub findInPlus_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        ' Drops the reference to the session document when the dialog closes.
+        ' Drops the reference to the session document when the dialog closes, and ends a scan
+        ' that is still running.
+        searchStopped = True
         objfive = Nothing
     End Sub
 
@@ -138,6 +145,7 @@ Public Class findInPlus
         pagesLBL.Text = "Your session is configured for " + objfive.TerminalPages(0).ToString + " pages."
         findBTN.Enabled = False
         found = False
+        searchStopped = False
         ' An empty phrase must be stopped here, since Mid with length 0 returns "" and would match
         ' at offset 1 at once.
         If searchTextTB.Text = "" Then
@@ -151,8 +159,10 @@ Public Class findInPlus
         objfive.SendKeyDown(CursorHome, 0)
         objfive.SendKeyDown(CursorRight, 0)
         ' DoEvents here and inside the scan keeps the form responsive, but it also lets other
-        ' button clicks run while a search is in progress.
+        ' button clicks run while a search is in progress, so after each one the scan ends if
+        ' Stop / New Search or closing the dialog stopped it.
         System.Windows.Forms.Application.DoEvents()
+        If searchStopped Then Exit Sub
         For pagesToSearch = 1 To objfive.TerminalPages(0)
             Dim lookFor As String = objfive.GetCurrentScreen
             ' Each screen is scanned as one flat string of 1920 characters (80 x 24, as in the
@@ -163,15 +173,18 @@ Public Class findInPlus
                     ' Both sides are upper-cased so the comparison ignores case.
                     If UCase(Mid(lookFor, I, Len(searchTextTB.Text))) <> UCase(searchTextTB.Text) Then
                         System.Windows.Forms.Application.DoEvents()
+                        If searchStopped Then Exit Sub
                     Else
                         found = True
                         objfive.SetCursor(I)
                         System.Windows.Forms.Application.DoEvents()
+                        If searchStopped Then Exit Sub
                         ' The match is selected by sending one SelRight per character of the
                         ' phrase.
                         For c = 1 To Len(searchTextTB.Text)
                             objfive.SendKeyDown(SelRight, 0)
                             System.Windows.Forms.Application.DoEvents()
+                            If searchStopped Then Exit Sub
                         Next
                         LastFindPage = pagesToSearch
                         LastFindOffset = I
@@ -186,13 +199,16 @@ Public Class findInPlus
                 Else
                     If Mid(lookFor, I, Len(searchTextTB.Text)) <> searchTextTB.Text Then
                         System.Windows.Forms.Application.DoEvents()
+                        If searchStopped Then Exit Sub
                     Else
                         found = True
                         objfive.SetCursor(I)
                         System.Windows.Forms.Application.DoEvents()
+                        If searchStopped Then Exit Sub
                         For c = 1 To Len(searchTextTB.Text)
                             objfive.SendKeyDown(SelRight, 0)
                             System.Windows.Forms.Application.DoEvents()
+                            If searchStopped Then Exit Sub
                         Next
                         LastFindPage = pagesToSearch
                         LastFindOffset = I
@@ -229,9 +245,11 @@ Public Class findInPlus
         pagesLBL.Text = "Your session is configured for " + objfive.TerminalPages(0).ToString + " pages."
         findNextBTN.Enabled = False
         found = False
+        searchStopped = False
         remarksTB.Text = "Searching....."
         objfive.SendKeyDown(CursorRight, 0)
         System.Windows.Forms.Application.DoEvents()
+        If searchStopped Then Exit Sub
         ' Resumes from the page that held the last match, relying on the terminal still showing
         ' that page.
         For pagesToSearch = LastFindPage To objfive.TerminalPages(0)
@@ -242,13 +260,16 @@ Public Class findInPlus
                 If ignoreCaseCB.Checked = True Then
                     If UCase(Mid(lookFor, I, Len(searchTextTB.Text))) <> UCase(searchTextTB.Text) Then
                         System.Windows.Forms.Application.DoEvents()
+                        If searchStopped Then Exit Sub
                     Else
                         found = True
                         objfive.SetCursor(I)
                         System.Windows.Forms.Application.DoEvents()
+                        If searchStopped Then Exit Sub
                         For c = 1 To Len(searchTextTB.Text)
                             objfive.SendKeyDown(SelRight, 0)
                             System.Windows.Forms.Application.DoEvents()
+                            If searchStopped Then Exit Sub
                         Next
                         LastFindPage = pagesToSearch
                         LastFindOffset = I
@@ -263,13 +284,16 @@ Public Class findInPlus
                 Else
                     If Mid(lookFor, I, Len(searchTextTB.Text)) <> searchTextTB.Text Then
                         System.Windows.Forms.Application.DoEvents()
+                        If searchStopped Then Exit Sub
                     Else
                         found = True
                         objfive.SetCursor(I)
                         System.Windows.Forms.Application.DoEvents()
+                        If searchStopped Then Exit Sub
                         For c = 1 To Len(searchTextTB.Text)
                             objfive.SendKeyDown(SelRight, 0)
                             System.Windows.Forms.Application.DoEvents()
+                            If searchStopped Then Exit Sub
                         Next
                         LastFindPage = pagesToSearch
                         LastFindOffset = I
@@ -291,6 +315,7 @@ Public Class findInPlus
                 ' start is evaluated afresh on each page.
                 LastFindOffset = 0
                 System.Windows.Forms.Application.DoEvents()
+                If searchStopped Then Exit Sub
 
             End If
         Next
@@ -302,10 +327,11 @@ Public Class findInPlus
     End Sub
 
     ''' <summary>
-    ''' Resets the dialog for a new search; LastFindPage and LastFindOffset are left as they are
-    ''' until a new match replaces them.
+    ''' Stops a running scan and resets the dialog for a new search; LastFindPage and
+    ''' LastFindOffset are left as they are until a new match replaces them.
     ''' </summary>
     Private Sub stopNewSearchBTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stopNewSearchBTN.Click
+        searchStopped = True
         pagesLBL.Text = "Your session is configured for " + objfive.TerminalPages(0).ToString + " pages."
         searchTextTB.Enabled = True
         searchTextTB.Text = ""

@@ -85,6 +85,25 @@ Public Class FindInPlusTests
         Assert.Equal(7 + 5, Cursor)
     End Sub
 
+    ''' <summary>Once the scan for phrase has begun, the user does what interrupt does.</summary>
+    Private Sub FindInterruptedBy(ByVal phrase As String, ByVal interrupt As Action)
+        AddHandler window.remarksTB.TextChanged, Sub() If window.remarksTB.Text = "Searching....." Then window.BeginInvoke(interrupt)
+        Find(phrase)
+    End Sub
+
+    <Fact>
+    Public Sub StopNewSearchDuringAScanEndsIt()
+        FindInterruptedBy("zulu", AddressOf window.stopNewSearchBTN.PerformClick)
+        Assert.Equal("", window.remarksTB.Text)
+        Assert.Equal({True, True, False, False}, {window.searchTextTB.Enabled, window.findBTN.Enabled, window.findNextBTN.Enabled, window.stopNewSearchBTN.Enabled})
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheDialogDuringAScanEndsIt()
+        FindInterruptedBy("zulu", AddressOf window.Close)
+        Assert.True(window.IsDisposed)
+    End Sub
+
     <Fact>
     Public Sub FindWithAnEmptyPhraseAsksForOne()
         Assert.Equal("You must enter a search string before you click Find!", Find(""))
