@@ -474,6 +474,7 @@ Public Class CPUBusy
             'cursor position returned the lengths of 0 for the column and row 
             'positions, like something is  messed up in the  
             'screen buffer...
+            Timer2.Start()
             Exit Sub
         End If
 
@@ -517,6 +518,7 @@ Public Class CPUBusy
             'cursor position returned the lengths of 0 for the column and row 
             'positions, like something is  messed up in the  
             'screen buffer...
+            Timer2.Start()
             Exit Sub
         End If
 
@@ -556,6 +558,7 @@ Public Class CPUBusy
             'cursor position returned the lengths of 0 for the column and row 
             'positions, like something is  messed up in the  
             'screen buffer...
+            Timer2.Start()
             Exit Sub
         End If
 

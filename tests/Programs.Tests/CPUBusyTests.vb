@@ -52,8 +52,16 @@ Public Class CPUBusyTests
         Next
     End Sub
 
-    Private Sub CPUBusy_Set(ByVal name As String, ByVal value As Double)
+    Private Sub CPUBusy_Set(ByVal name As String, ByVal value As Object)
         window.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(window, value)
+    End Sub
+
+    <Fact>
+    Public Sub KeepsPollingAfterAReplyWithoutTheTimes()
+        ' No processor 99 answers, so the screen shows *ERROR* and none of the time labels.
+        CPUBusy_Set("CPUToMonitor", "99")
+        Invoke(window, "Timer1_Tick", Nothing, EventArgs.Empty)
+        Assert.True(window.Timer2.Enabled)
     End Sub
 
     <Fact>
