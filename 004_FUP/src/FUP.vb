@@ -738,13 +738,13 @@ Public Class FUP
     End Sub
 
     Private Sub LBSubVols_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBSubVols.SelectedIndexChanged
-        If StartupDone = True Then
+        If StartupDone = True AndAlso LBSubVols.SelectedIndex <> -1 Then
             GetFiles(LBSubVols.SelectedItem)
         End If
     End Sub
 
     Private Sub LBFiles_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBFiles.SelectedIndexChanged
-        If StartupDone = True Then
+        If StartupDone = True AndAlso LBFiles.SelectedIndex <> -1 Then
             GetFileDetails(LBFiles.SelectedItem)
         End If
     End Sub

@@ -47,6 +47,14 @@ Public Class FUPTests
     End Sub
 
     <Fact>
+    Public Sub ASubvolumeListLeftWithoutASelectionLoadsNothing()
+        ' Emptying the list for another volume raises this on Windows.
+        window.LBSubVols.SelectedIndex = -1
+        Assert.Equal(Enumerable.Range(1, 9).Select(Function(n) "PROG" & n), Items(window.LBFiles))
+        Assert.Equal("File Detail - $DATA01.APPS.PROG1", window.GroupBox6.Text)
+    End Sub
+
+    <Fact>
     Public Sub PickingAFileShowsItsDetails()
         window.LBFiles.SelectedIndex = 8
         Assert.Equal("File Detail - $DATA01.APPS.PROG9", window.GroupBox6.Text)
