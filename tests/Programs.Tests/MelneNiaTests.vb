@@ -90,6 +90,19 @@ Public Class MelneNiaTests
     End Sub
 
     <Fact>
+    Public Sub TheOtherVersionsSetupWritesTheSessionsItConnectsWith()
+        Using other As New MelneNia.Main_Renamed()
+            other.Show()
+            Answering(Sub() other.Command1.PerformClick(),
+                      Sub(dialog)
+                          CType(dialog, MelneNia.Setup).address.Text = "127.0.0.1"
+                          CType(dialog, MelneNia.Setup).OKButton.PerformClick()
+                      End Sub)
+            Assert.Equal({"127.0.0.1", "23"}, {"TCPAddress1", "TCPPort1"}.Select(AddressOf other.Act6530x1.GetConfigItem))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SetupRefusesAnEmptyHostAndCancelChangesNothing()
         Dim messages = Setup(Sub(dialog)
                                  dialog.port.Text = "2424"
