@@ -40,10 +40,10 @@ namespace Act6530xLib {
         
         private void Init() {
             System.Runtime.InteropServices.ComTypes.IConnectionPoint tempConnectionPoint = null;
-            System.Guid tmpGUID = new System.Guid(new byte[] {208, 106, 137, 69, 248, 188, 209, 17, 178, 211, 0, 96, 8, 7, 8, 220});
-            // FindConnectionPoint gets the interface ID as a GUID built from a fixed 16-byte
-            // array. If the container does not expose that point, the call fails and the add fails
-            // with it. In that case the point stays null, and the next add retries.
+            System.Guid tmpGUID = typeof(DOhioOIAEvents).GUID;
+            // FindConnectionPoint gets the source interface's GUID. If the container does not
+            // expose that point, the call fails and the add fails with it. In that case the point
+            // stays null, and the next add retries.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref tmpGUID, out tempConnectionPoint);
             this.m_ConnectionPoint = tempConnectionPoint;
             // Init always replaces the list. It runs only while the point is null, and at those
@@ -149,12 +149,12 @@ namespace Act6530xLib {
         public int m_dwCookie;
         
         /// <summary>
-        /// The update, cursor and onset arguments are passed to the handler as received, with no
+        /// The update, start and end arguments are passed to the handler as received, with no
         /// check or copy.
         /// </summary>
-        public void OnScreenChanged(OHIO_UPDATE update, COhioPosition cursor, COhioPosition onset) {
+        public void OnScreenChanged(OHIO_UPDATE inUpdate, COhioPosition inStart, COhioPosition inEnd) {
             if ((this.m_OnScreenChangedDelegate != null)) {
-                this.m_OnScreenChangedDelegate(update, cursor, onset);
+                this.m_OnScreenChangedDelegate(inUpdate, inStart, inEnd);
             }
         }
         
@@ -193,7 +193,7 @@ namespace Act6530xLib {
         
         private void Init() {
             System.Runtime.InteropServices.ComTypes.IConnectionPoint tempConnectionPoint = null;
-            System.Guid tmpGUID = new System.Guid(new byte[] {197, 106, 137, 69, 248, 188, 209, 17, 178, 211, 0, 96, 8, 7, 8, 220});
+            System.Guid tmpGUID = typeof(IOhioScreenEvents).GUID;
             this.m_ConnectionPointContainer.FindConnectionPoint(ref tmpGUID, out tempConnectionPoint);
             this.m_ConnectionPoint = tempConnectionPoint;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -357,19 +357,19 @@ namespace Act6530xLib {
         /// The three values are passed by reference, so changes the handler makes are returned to
         /// the control through the ref parameters. With no handler set, they go back unchanged.
         /// </summary>
-        public void RawKey(ref int buttonFlags, ref int virtualKey, ref short ascii) {
+        public void RawKey(ref int piKey, ref int piUnicode, ref short psContinue) {
             if ((this.m_RawKeyDelegate != null)) {
-                this.m_RawKeyDelegate(ref buttonFlags, ref virtualKey, ref ascii);
+                this.m_RawKeyDelegate(ref piKey, ref piUnicode, ref psContinue);
             }
         }
         
         /// <summary>
-        /// The request string goes to the handler as received. A null from the control is passed on
+        /// The command line goes to the handler as received. A null from the control is passed on
         /// as null.
         /// </summary>
-        public void OnCommandLineEntered(string request) {
+        public void OnCommandLineEntered(string inCommandLine) {
             if ((this.m_OnCommandLineEnteredDelegate != null)) {
-                this.m_OnCommandLineEnteredDelegate(request);
+                this.m_OnCommandLineEnteredDelegate(inCommandLine);
             }
         }
 
@@ -392,7 +392,7 @@ namespace Act6530xLib {
         
         private void Init() {
             System.Runtime.InteropServices.ComTypes.IConnectionPoint tempConnectionPoint = null;
-            System.Guid tmpGUID = new System.Guid(new byte[] {59, 91, 65, 151, 80, 128, 8, 64, 133, 29, 28, 194, 202, 86, 118, 22});
+            System.Guid tmpGUID = typeof(IAct6530xEvents).GUID;
             this.m_ConnectionPointContainer.FindConnectionPoint(ref tmpGUID, out tempConnectionPoint);
             this.m_ConnectionPoint = tempConnectionPoint;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -543,9 +543,9 @@ namespace Act6530xLib {
         // Keep track of the connection cookie
         public int m_dwCookie;
         
-        public void OnScreenChanged(OHIO_UPDATE update, COhioPosition cursor, COhioPosition onset) {
+        public void OnScreenChanged(OHIO_UPDATE inUpdate, COhioPosition inStart, COhioPosition inEnd) {
             if ((this.m_OnScreenChangedDelegate != null)) {
-                this.m_OnScreenChangedDelegate(update, cursor, onset);
+                this.m_OnScreenChangedDelegate(inUpdate, inStart, inEnd);
             }
         }
         
@@ -582,7 +582,7 @@ namespace Act6530xLib {
             System.Runtime.InteropServices.ComTypes.IConnectionPoint tempConnectionPoint = null;
             // This connection point is separate from the IOhioScreenEvents one. A handler added
             // here must also be removed through this provider.
-            System.Guid tmpGUID = new System.Guid(new byte[] {199, 106, 137, 69, 248, 188, 209, 17, 178, 211, 0, 96, 8, 7, 8, 220});
+            System.Guid tmpGUID = typeof(DOhioScreenEvents).GUID;
             this.m_ConnectionPointContainer.FindConnectionPoint(ref tmpGUID, out tempConnectionPoint);
             this.m_ConnectionPoint = tempConnectionPoint;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -768,7 +768,7 @@ namespace Act6530xLib {
         
         private void Init() {
             System.Runtime.InteropServices.ComTypes.IConnectionPoint tempConnectionPoint = null;
-            System.Guid tmpGUID = new System.Guid(new byte[] {38, 235, 102, 76, 253, 0, 212, 17, 164, 168, 0, 80, 4, 99, 121, 53});
+            System.Guid tmpGUID = typeof(_DAct6530xEvents).GUID;
             this.m_ConnectionPointContainer.FindConnectionPoint(ref tmpGUID, out tempConnectionPoint);
             this.m_ConnectionPoint = tempConnectionPoint;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();

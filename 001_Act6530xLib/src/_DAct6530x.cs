@@ -4,13 +4,12 @@ namespace Act6530xLib
     using System.Runtime.CompilerServices;
 
 	/// <summary>
-	/// TypeLibType 4112 combines the Dispatchable and Hidden flags, and InterfaceType 2 means a
-	/// pure dispinterface. Every call is late-bound through IDispatch::Invoke by DispId, so the
-	/// DispId values must match the control's type library exactly.
+	/// A hidden, pure dispinterface. Every call is late-bound through IDispatch::Invoke by DispId,
+	/// so the DispId values must match the control's type library exactly.
 	/// </summary>
-	[TypeLibType((short)4112)]
+	[TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDispatchable)]
 	[Guid("4C66EB25-00FD-11D4-A4A8-005004637935")]
-	[InterfaceType((short)2)]
+	[InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
 	[ComImport]
 	public interface _DAct6530x
 	{
@@ -328,8 +327,8 @@ namespace Act6530xLib
 	/// source interface, or a connection-point sink will not receive the events.
 	/// </summary>
 	[Guid("4C66EB26-00FD-11D4-A4A8-005004637935")]
-	[InterfaceType((short)2)]
-	[TypeLibType((short)4112)]
+	[InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+	[TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDispatchable)]
 	[ComImport]
 	public interface _DAct6530xEvents
 	{
