@@ -1,14 +1,7 @@
 namespace Act6530xLib
 {
-    using System;
-    using System.CodeDom.Compiler;
-    using System.Diagnostics.CodeAnalysis;
-    using System.Reflection.Emit;
-    using System.Resources;
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
-    using System.Security;
-    using System.Security.Permissions;
 
     /// <summary>
     /// Row and column value object that the other interfaces pass around.

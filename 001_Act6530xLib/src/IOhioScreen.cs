@@ -1,15 +1,8 @@
 namespace Act6530xLib
 {
-    using System;
-    using System.CodeDom.Compiler;
-    using System.Diagnostics.CodeAnalysis;
     using System.Reflection;
-    using System.Reflection.Emit;
-    using System.Resources;
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
-    using System.Security;
-    using System.Security.Permissions;
 
     /// <summary>
     /// Screen text access. Its default member is OIA.

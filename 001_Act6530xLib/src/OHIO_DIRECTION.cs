@@ -1,13 +1,5 @@
 namespace Act6530xLib
 {
-    using System.CodeDom.Compiler;
-    using System.Diagnostics.CodeAnalysis;
-    using System.Reflection.Emit;
-    using System.Resources;
-    using System.Runtime.CompilerServices;
-    using System.Security;
-    using System.Security.Permissions;
-
     /// <summary>
     /// Search direction for FindString and FindByString.
     /// </summary>

@@ -1,13 +1,5 @@
 namespace Act6530xLib
 {
-    using System.CodeDom.Compiler;
-    using System.Diagnostics.CodeAnalysis;
-    using System.Reflection.Emit;
-    using System.Resources;
-    using System.Runtime.CompilerServices;
-    using System.Security;
-    using System.Security.Permissions;
-
     /// <summary>
     /// APP and MYJOB share the value 1, so converting 1 back to a name gives only one of them.
     /// </summary>

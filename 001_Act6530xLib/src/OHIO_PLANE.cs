@@ -1,13 +1,5 @@
 namespace Act6530xLib
 {
-    using System.CodeDom.Compiler;
-    using System.Diagnostics.CodeAnalysis;
-    using System.Reflection.Emit;
-    using System.Resources;
-    using System.Runtime.CompilerServices;
-    using System.Security;
-    using System.Security.Permissions;
-
     /// <summary>
     /// Bit flags, so planes can be combined, for example TEXT|FIELD = 5.
     /// </summary>
