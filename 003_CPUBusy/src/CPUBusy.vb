@@ -33,10 +33,6 @@ Public Class CPUBusy
     'BELOW ARE THE HLLAPI SUBROUTINES AND DEFINITIONS
 
     Const Tabkey = 235
-    ''' <summary>
-    ''' Also used in the tick handler as the 15-character read length for the interrupt and idle
-    ''' times, so changing it changes those reads.
-    ''' </summary>
     Const Backtab = 15
     Const KeypadTab = 204
     Const KeypadShiftTab = 214
@@ -347,7 +343,7 @@ Public Class CPUBusy
     End Sub
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub CPUBusy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         numCPUs = 0
 
@@ -384,7 +380,7 @@ Public Class CPUBusy
         ProgressBar1.BackColor = Color.White
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub CPUBusy_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         ' shuttingDown must be set before ShutHllapi so its error check is skipped, and the timer
         ' is disposed first so no tick runs during the disconnect's DoEvents.
@@ -416,7 +412,7 @@ Public Class CPUBusy
 
 
     'Timer2 tick, wait for # sends every second.
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Dim fn As Integer = 0
         Dim ln As Integer = 0
         Dim rc As Integer = 0
@@ -524,9 +520,9 @@ Public Class CPUBusy
 
         rc = ln + 76                           ' set start position
         fn = 8                                   ' find character string
-        ' Backtab is 15, so this reads 15 characters, against 18 for the busy time, starting 76
-        ' past the found position.
-        ln = Backtab                                  ' set chars to read
+        ' This reads 15 characters, against 18 for the busy time, starting 76 past the found
+        ' position.
+        ln = 15                                  ' set chars to read
         s = ""                                    ' clear string
         s = s.PadRight(ln, Chr(0))                    ' initialize s to len chrs
         hllapi(fn, s, ln, rc)
@@ -536,7 +532,7 @@ Public Class CPUBusy
         Application.DoEvents()
 
 
-        s2 = Mid(s, 1, Backtab)
+        s2 = Mid(s, 1, 15)
         total_interrupt_ticks = nummilsec(s2)
 
         'now idle time
@@ -564,7 +560,7 @@ Public Class CPUBusy
 
         rc = ln + 76                           ' set start position
         fn = 8                                   ' find character string
-        ln = Backtab                                  ' set chars to read
+        ln = 15                                  ' set chars to read
         s = ""                                    ' clear string
         s = s.PadRight(ln, Chr(0))                    ' initialize s to len chrs
         hllapi(fn, s, ln, rc)
@@ -574,7 +570,7 @@ Public Class CPUBusy
         Application.DoEvents()
 
 
-        s2 = Mid(s, 1, Backtab)
+        s2 = Mid(s, 1, 15)
         total_idle_ticks = nummilsec(s2)
 
         total_ticks = total_busy_ticks + total_interrupt_ticks + total_idle_ticks
@@ -623,9 +619,9 @@ Public Class CPUBusy
         Dim fn, rc, ln As Integer
 
         Dim s As String = Prompt
-        ' CursorDown is 80, so this issues HLLAPI function 80 with the prompt text and rc set to 5
-        ' on entry; a nonzero rc on return counts as no prompt.
-        fn = CursorDown
+        ' HLLAPI function 80 waits for the prompt text, with rc set to 5 on entry; a nonzero rc on
+        ' return counts as no prompt.
+        fn = 80
         ln = Len(s)
         rc = 5
         hllapi(fn, s, ln, rc)

@@ -46,7 +46,7 @@ Public Class CPUBusyTests
             CPUBusy_Set("last_total_busy_ticks", now(0) - whole * share.Item1 / 100)
             CPUBusy_Set("last_total_interrupt_ticks", now(1) - whole * 0.05)
             CPUBusy_Set("last_total_idle_ticks", now(2) - whole * (0.95 - share.Item1 / 100))
-            Invoke(window, "Timer1_Tick", Nothing, EventArgs.Empty)
+            Invoke(window, "Timer2_Tick", Nothing, EventArgs.Empty)
             Assert.Equal(share.Item1 & "%", window.Label7.Text)
             Assert.Equal(share.Item2, window.ProgressBar1.ForeColor)
         Next
@@ -60,7 +60,7 @@ Public Class CPUBusyTests
     Public Sub KeepsPollingAfterAReplyWithoutTheTimes()
         ' No processor 99 answers, so the screen shows *ERROR* and none of the time labels.
         CPUBusy_Set("CPUToMonitor", "99")
-        Invoke(window, "Timer1_Tick", Nothing, EventArgs.Empty)
+        Invoke(window, "Timer2_Tick", Nothing, EventArgs.Empty)
         Assert.True(window.Timer2.Enabled)
     End Sub
 
