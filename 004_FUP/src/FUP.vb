@@ -149,7 +149,7 @@ Public Class FUP
     Const SelUp As Integer = 230 '&HE6
     Const SelRight As Integer = 231 '&HE7
     Const SelLeft As Integer = 232 '&HE8
-    'Because Halapi is MS-DOS based it doesn't cares about the ASCII code!!.
+    'Because HLLAPI is MS-DOS based it doesn't cares about the ASCII code!!.
     Const bel As Integer = &H7 ' Ctrl G
     Const bs As Integer = &H8 ' Backspace
     Const ht As Integer = &H9 ' Tab 
@@ -343,11 +343,10 @@ Public Class FUP
         End If
 
         a = ln
-        rc = ln + Backtab
+        rc = ln + 15
         ' After a search with fn 6, ln holds the screen position where the text starts, and the
-        ' values sit 15 positions to its right. Backtab, CursorDown and RollDown are used below
-        ' only for their numbers (15, 80, 160), not as keys. With "System name" found at 82, the
-        ' five fields are read at 97, 177, 257, 337 and 417.
+        ' values sit 15 positions to its right, one row (80 positions) apart. With "System name"
+        ' found at 82, the five fields are read at 97, 177, 257, 337 and 417.
         a = rc
 
         'SystemName
@@ -362,7 +361,7 @@ Public Class FUP
         Application.DoEvents()
         TBSysName.Text = s.Trim()
         'ExpandNodeNumber
-        rc = a + CursorDown
+        rc = a + 80
 
 
         fn = 8
@@ -375,7 +374,7 @@ Public Class FUP
         TBNodeNum.Text = s.Trim()
 
         'CurrentSYSnnNumber
-        rc = a + RollDown
+        rc = a + 160
 
         fn = 8
         ln = 16
@@ -470,7 +469,7 @@ Public Class FUP
             Else
                 more = False
             End If
-            a = a + CursorDown
+            a = a + 80
 
         Loop
         ' At least one entry must have been read; on an empty list this assignment throws. Setting
@@ -682,7 +681,7 @@ Public Class FUP
 
 
             LBFileDetail.Items.Add(s.Trim)
-            Increment += CursorDown
+            Increment += 80
 
         Loop
 
