@@ -128,8 +128,7 @@ Public Class findInPlus
         Dim cursorPosition As Integer = objfive.GetCursor(1)
         ' Dividing by 80 and then 24 turns the cursor offset into a count of 1920-character
         ' screens.
-        Dim temp = cursorPosition / 80 / 24
-        cursorPageStartup = temp
+        cursorPageStartup = cursorPosition / 80 / 24
     End Sub
 
     Private Sub findInPlus_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
