@@ -76,7 +76,7 @@ Friend Class ActiveX_VB
     ''' Applies colours and display options at startup, before any connection is made. Host settings
     ''' come only from Setup.
     ''' </summary>
-    Private Sub Main_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub ActiveX_VB_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim ColorAttributes(256) As UInt16
 
         ' Entries 0 to 31 each take a string of the form "x" plus four hex digits. Entries 16 to
@@ -119,7 +119,7 @@ Friend Class ActiveX_VB
         Act6530x1.SetConfigItem("ShiftEscapeFunction", "109")   'Make Shift-esc-m the tandem function (print)
         Act6530x1.SetConfigItem("BlinkInterval", "1000")        'Make screen blink slower
         Act6530x1.SetConfigItem("UnderlineMapping", "1")        'Make underline mapped to monochrome 
-        Act6530x1.SetConfigItem("AutoFontSize", CStr(2))        'Enable auto font sizing
+        Act6530x1.SetConfigItem("AutoFontSize", "2")            'Enable auto font sizing
         Act6530x1.SetConfigItem("BorderColor", "x000080")       'Set Boarder color to blue
         ' Caps the number of stored scroll-back pages; the note below covers buffering.
         Act6530x1.SetConfigItem("MaxPages", "400")
@@ -149,7 +149,7 @@ Friend Class ActiveX_VB
         Act6530x1.Focus()
     End Sub
 
-    Private Sub Main_Resize(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Resize
+    Private Sub ActiveX_VB_Resize(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Resize
         ' Guards against a collapsed window. The offsets map the outer window size to the control:
         ' the button strip above the control starts it at y=52, and the rest is window frame. For
         ' example, a window 840 by 514 gives a control 824 by 424.
@@ -320,7 +320,7 @@ Friend Class ActiveX_VB
     Private Sub sendSpecialKey(ByVal sKey As Object)
         ' sKey must convert to an integer that Chr accepts. The control receives "^@" followed by
         ' that single character.
-        Act6530x1.Key("^@" & CStr(Chr(CInt(sKey))))
+        Act6530x1.Key("^@" & Chr(CInt(sKey)))
         Act6530x1.Focus()
     End Sub
 

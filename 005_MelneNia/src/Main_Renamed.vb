@@ -151,15 +151,15 @@ Public Class Main_Renamed
     End Sub
 
     Private Sub Main_Resize(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Resize
-        Const TwoPixels As Double = 120
-        Const fontheight As Double = 1400
+        Const ReservedWidth As Double = 120
+        Const ReservedHeight As Double = 1400
 
         Dim Height1, Width1
         ' Me.Height is the outer form height, so the 1400 twips cover the button rows and the
         ' window frame. At 15 twips per pixel, a 515-pixel form gives 7725 - 1400 = 6325 twips,
         ' about 421 pixels.
-        Height1 = Microsoft.VisualBasic.Compatibility.VB6.PixelsToTwipsY(Me.Height) - 1400
-        Width1 = Microsoft.VisualBasic.Compatibility.VB6.PixelsToTwipsX(Me.Width) - TwoPixels
+        Height1 = Microsoft.VisualBasic.Compatibility.VB6.PixelsToTwipsY(Me.Height) - ReservedHeight
+        Width1 = Microsoft.VisualBasic.Compatibility.VB6.PixelsToTwipsX(Me.Width) - ReservedWidth
 
         ' Resizing is skipped when the form is shrunk below the reserved space, so the terminal
         ' never gets a zero or negative size.
